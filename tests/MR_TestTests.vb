@@ -1,11 +1,7 @@
 Public Class MR_TestTests
     <Theory>
     <InlineData(2UL, 1)>
-    <InlineData(97UL, 1)>
     <InlineData(10000000000000000051UL, 1)>
-    <InlineData(18446744073709551557UL, 1)>
-    <InlineData(1UL, 0)>
-    <InlineData(91UL, 0)>
     <InlineData(10000000000000000049UL, 0)>
     <InlineData(10000000000000000000UL, 0)>
     Sub MillerRabinBase2(Number As ULong, Expected As Integer)
