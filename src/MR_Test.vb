@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On 
 
 Module MR_Test
-    Declare Function timeGetTime Lib "winmm" () As Long
+    Declare Function timeGetTime Lib "winmm" () As UInteger
 
     ''' <summary>
     ''' The alias must match the DLL's exported name exactly, or calls fail at runtime.

@@ -1,11 +1,12 @@
 /* Stand-in for Windows' winmm library: only timeGetTime, which src/MR_Test.vb declares
-   and Form1 times its test loop with. Milliseconds of a monotonic clock, 64-bit as the
-   Declare's Long reads it. Built as libwinmm.so beside MrPrimerVB.exe, where Mono finds it. */
+   and Form1 times its test loop with. Milliseconds of a monotonic clock, 32-bit and
+   unsigned as Windows' DWORD and the Declare's UInteger. Built as libwinmm.so beside
+   MrPrimerVB.exe, where Mono finds it. */
 #include <time.h>
 
-long long timeGetTime(void)
+unsigned int timeGetTime(void)
 {
     struct timespec T;
     clock_gettime(CLOCK_MONOTONIC, &T);
-    return (long long)T.tv_sec * 1000 + T.tv_nsec / 1000000;
+    return (unsigned int)T.tv_sec * 1000 + T.tv_nsec / 1000000;
 }
